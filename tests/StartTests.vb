@@ -1,0 +1,20 @@
+Public Class StartTests
+
+    <Fact>
+    Public Sub StartShowsTheDefaultForm1WithItsEditor()
+        Dim mainIsDefault As Boolean, holdsEditor As Boolean
+        Dim onIdle As EventHandler = Nothing
+        onIdle = Sub()
+                     RemoveHandler Application.Idle, onIdle
+                     Dim shown As Form = Application.OpenForms(0)
+                     mainIsDefault = shown Is JuctionHTML.My.MyProject.Forms.Form1
+                     holdsEditor = shown.Controls.Contains(JuctionHTML.My.MyProject.Forms.Form1.RichTextBox1)
+                     shown.Close()
+                 End Sub
+        AddHandler Application.Idle, onIdle
+        JuctionHTML.My.MyProject.Application.Run(New String() {})
+        Assert.True(mainIsDefault)
+        Assert.True(holdsEditor)
+    End Sub
+
+End Class
