@@ -1,3 +1,5 @@
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 Public Class StartTests
 
     <Fact>
@@ -7,12 +9,12 @@ Public Class StartTests
         onIdle = Sub()
                      RemoveHandler Application.Idle, onIdle
                      Dim shown As Form = Application.OpenForms(0)
-                     mainIsDefault = shown Is JuctionHTML.My.MyProject.Forms.Form1
-                     holdsEditor = shown.Controls.Contains(JuctionHTML.My.MyProject.Forms.Form1.RichTextBox1)
+                     mainIsDefault = shown Is MyProject.Forms.Form1
+                     holdsEditor = shown.Controls.Contains(MyProject.Forms.Form1.RichTextBox1)
                      shown.Close()
                  End Sub
         AddHandler Application.Idle, onIdle
-        JuctionHTML.My.MyProject.Application.Run(New String() {})
+        MyProject.Application.Run(New String() {})
         Assert.True(mainIsDefault)
         Assert.True(holdsEditor)
     End Sub
