@@ -21,7 +21,6 @@ Public Class Form1Tests
         dialog.TextBox2.Text = "Example"
         Assert.Equal("say <a href=http://example.org>Example</a>", Pick(Function(f) f.LinkToolStripMenuItem, dialog, dialog.OK_Button))
         dialog = MyProject.Forms.link
-        dialog.TextBox1.Text = "http://example.org"
         Assert.Equal("say hello", Pick(Function(f) f.LinkToolStripMenuItem, dialog, dialog.Cancel_Button))
     End Sub
 
