@@ -17,9 +17,9 @@ Public Class Form1Tests
     <Fact>
     Public Sub LinkInsertsTheAnchorInPlaceOfTheSelectionAndCancelLeavesTheText()
         Dim dialog As JuctionHTML.link = MyProject.Forms.link
-        dialog.TextBox1.Text = "http://example.org"
+        dialog.TextBox1.Text = "docs/user guide.html"
         dialog.TextBox2.Text = "Example"
-        Assert.Equal("say <a href=http://example.org>Example</a>", Pick(Function(f) f.LinkToolStripMenuItem, dialog, dialog.OK_Button))
+        Assert.Equal("say <a href=""docs/user guide.html"">Example</a>", Pick(Function(f) f.LinkToolStripMenuItem, dialog, dialog.OK_Button))
         dialog = MyProject.Forms.link
         Assert.Equal("say hello", Pick(Function(f) f.LinkToolStripMenuItem, dialog, dialog.Cancel_Button))
     End Sub
